@@ -63,7 +63,6 @@ Partial Class FrmMain
         '
         'TambolaTip
         '
-        Me.TambolaTip.BackColor = System.Drawing.Color.Transparent
         Me.TambolaTip.ForeColor = System.Drawing.Color.Maroon
         '
         'TokList

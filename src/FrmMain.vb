@@ -249,7 +249,7 @@ Public Class FrmMain
             My.Settings.LastUpdateCheck = Now
             Dim W As New Net.WebClient
             Dim CV As String = Application.ProductVersion
-            Dim LV As String = W.DownloadString("https://www.product-site.example/version.txt")
+            Dim LV As String = W.DownloadString(My.Settings.UpdateUrl)
             If LV.Trim <> CV.Trim Then
                 If MsgBox("A Update for this file is Available." & vbCrLf & " Do you want to visit the product page to download latest Version?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     Process.Start("http://download.cnet.com/Tambola-Adda/3000-2647_4-75958580.html")
@@ -274,6 +274,7 @@ Public Class FrmMain
         If BtnTokenShow.Tag = "S" Then
             BtnTokenShow.Tag = "H"
             FrmSplitter.Panel1Collapsed = False
+            FrmSplitter.SplitterDistance = My.Settings.ScrSplitter
             BtnTokenShow.ImageIndex = 0
         Else
             BtnTokenShow.Tag = "S"
