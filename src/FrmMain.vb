@@ -205,6 +205,7 @@ Public Class FrmMain
                 LblHeader.ForeColor = My.Settings.HeadForeColor
                 LblHeader.BackColor = My.Settings.HeadBackColor
                 LblHeader.Height = LblHeader.PreferredHeight
+                LblHeader.Image = Nothing
                 If FileIO.FileSystem.FileExists(DataFolderPath + "\HeadingBack.png") Then
                     Dim F As New System.IO.FileStream(DataFolderPath + "\HeadingBack.png", IO.FileMode.Open, IO.FileAccess.Read)
                     LblHeader.Image = Image.FromStream(F)
