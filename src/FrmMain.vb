@@ -152,7 +152,7 @@ Public Class FrmMain
                     newfontsize /= 2.5
                 End If
                 LblTokens(x).Tag = newfontsize
-                If Tokens(x) = 0 Then
+                If Not LblTokens(x).Enabled Then
                     LblTokens(x).Font = New Font("Cambria", CSng(newfontsize), FontStyle.Regular, GraphicsUnit.Point)
                 Else
                     LblTokens(x).Font = New Font("Cambria", CSng(newfontsize), FontStyle.Bold, GraphicsUnit.Point)

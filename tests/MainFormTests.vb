@@ -159,6 +159,11 @@ Public Class MainFormTests
             Assert.Equal("H"c, Program.Settings.BoardTag)
             Assert.Equal(400, Main.FrmSplitter.SplitterDistance)
 
+            CallNumbers(Main, 3)
+            Main.BtnTokenShow.PerformClick()
+            Main.BtnTokenShow.PerformClick()
+            Assert.All(Board(Main), Sub(L) Assert.Equal(L.Enabled, L.Font.Bold))
+
             Dim Size = Board(Main)(0).Font.Size
             Main.FrmSplitter.SplitterDistance = 250
             Assert.Equal(250, Program.Settings.ScrSplitter)
