@@ -275,6 +275,7 @@ Public Class FrmMain
         If BtnTokenShow.Tag = "S" Then
             BtnTokenShow.Tag = "H"
             FrmSplitter.Panel1Collapsed = False
+            ' Mono lays a board shown again out at its smallest width, so the distance left is restored.
             FrmSplitter.SplitterDistance = My.Settings.ScrSplitter
             BtnTokenShow.ImageIndex = 0
         Else
