@@ -250,7 +250,13 @@ Public Class FrmMain
             My.Settings.LastUpdateCheck = Now
             Dim W As New Net.WebClient
             Dim CV As String = Application.ProductVersion
-            Dim LV As String = W.DownloadString(My.Settings.UpdateUrl)
+            ' A site that can't be reached leaves LV at the program's own version, so nothing is offered.
+            Dim LV As String = CV
+            Try
+                LV = W.DownloadString(My.Settings.UpdateUrl)
+            Catch ex As Exception
+
+            End Try
             If LV.Trim <> CV.Trim Then
                 If MsgBox("A Update for this file is Available." & vbCrLf & " Do you want to visit the product page to download latest Version?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     Process.Start("http://download.cnet.com/Tambola-Adda/3000-2647_4-75958580.html")

@@ -11,9 +11,10 @@ Module ModComm
         ' meanwhile.
         MilliSeconds /= 1000
         Dim StartTime As Double = Microsoft.VisualBasic.DateAndTime.Timer
+        ' Timer starts again from 0 at midnight, so the seconds gone by are counted modulo a day.
         Do
             Application.DoEvents()
-        Loop Until Microsoft.VisualBasic.DateAndTime.Timer >= StartTime + MilliSeconds
+        Loop Until (Microsoft.VisualBasic.DateAndTime.Timer - StartTime + 86400) Mod 86400 >= MilliSeconds
     End Sub
 
     Public Sub SetProductFolder()

@@ -64,4 +64,13 @@ Public Class UpdateCheckTests
         Assert.Equal({"/version.txt"}, Requests)
         Assert.Equal(Today, Program.Settings.LastUpdateCheck.Date)
     End Sub
+
+    <Fact>
+    Public Sub UnreachableSiteAsksNothingAndTheWindowStillOpens()
+        Site.Close()
+        Using Prompt As New Modal(Sub(Box) Box.Close()), Main = OpenMain()
+            Assert.True(Main.Visible)
+            Assert.False(Prompt.Shown)
+        End Using
+    End Sub
 End Class
