@@ -358,7 +358,7 @@ Partial Class FrmMain
         Me.TLPWinButtons.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
         Me.TLPWinButtons.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
         Me.TLPWinButtons.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
-        Me.TLPWinButtons.Controls.Add(Me.BtnSettings, 0, 0)
+        Me.TLPWinButtons.Controls.Add(Me.BtnSettings, 1, 0)
         Me.TLPWinButtons.Controls.Add(Me.BtnClose, 3, 0)
         Me.TLPWinButtons.Controls.Add(Me.BtnMin, 2, 0)
         Me.TLPWinButtons.Controls.Add(Me.BtnWeb, 0, 0)

@@ -18,10 +18,10 @@ Public Class FrmMain
             ' "A" turns that handling on.
             FrmSplitter.Tag = "M"
             FrmSplitter.SplitterDistance = My.Settings.ScrSplitter
-            FrmSplitter.Tag = "A"
         Catch ex As Exception
 
         End Try
+        FrmSplitter.Tag = "A"
         For x = 0 To LblTokens.Length - 2
             LblTokens(x) = New Label()
             LblTokens(x).Dock = DockStyle.Fill
@@ -207,9 +207,10 @@ Public Class FrmMain
                 LblHeader.Height = LblHeader.PreferredHeight
                 LblHeader.Image = Nothing
                 If FileIO.FileSystem.FileExists(DataFolderPath + "\HeadingBack.png") Then
-                    Dim F As New System.IO.FileStream(DataFolderPath + "\HeadingBack.png", IO.FileMode.Open, IO.FileAccess.Read)
-                    LblHeader.Image = Image.FromStream(F)
-                    F.Close()
+                    ' A copy of the picture is shown, since an image read from a stream needs it open.
+                    Using F As New System.IO.FileStream(DataFolderPath + "\HeadingBack.png", IO.FileMode.Open, IO.FileAccess.Read), Img As Image = Image.FromStream(F)
+                        LblHeader.Image = New Bitmap(Img)
+                    End Using
                 End If
             Else
                 LblHeader.Visible = False

@@ -85,8 +85,10 @@ Public Class FrmSettings
             ' The file is deleted at once rather than on OK, so Cancel does not bring the picture
             ' back; a missing file is ignored.
             My.Computer.FileSystem.DeleteFile(DataFolderPath & "\HeadingBack.png")
-        Catch ex As Exception
+        Catch ex As IO.FileNotFoundException
 
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly + 0, "Image Error")
         End Try
     End Sub
 
@@ -101,10 +103,11 @@ Public Class FrmSettings
             FileDlg.Title = "Select Background Image"
             If FileDlg.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Try
-                    Dim Img As Image = Image.FromFile(FileDlg.FileName)
-                    ' Any chosen format is re-encoded as PNG under one fixed name, replacing the
-                    ' previous picture immediately.
-                    Img.Save(DataFolderPath & "\HeadingBack.png", Imaging.ImageFormat.Png)
+                    Using Img As Image = Image.FromFile(FileDlg.FileName)
+                        ' Any chosen format is re-encoded as PNG under one fixed name, replacing the
+                        ' previous picture immediately.
+                        Img.Save(DataFolderPath & "\HeadingBack.png", Imaging.ImageFormat.Png)
+                    End Using
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.OkOnly + 0, "Image Error")
                 End Try
