@@ -195,7 +195,7 @@ Public Class FrmMain
     End Sub
     Private Sub LoadHeading()
 
-        Setproductfolder()
+        SetProductFolder()
 
         Try
             If My.Settings.ShowHeading = True Then
