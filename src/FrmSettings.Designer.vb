@@ -26,7 +26,7 @@ Partial Class FrmSettings
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.BtnFont = New System.Windows.Forms.Button
         Me.LblHeadText = New System.Windows.Forms.Label
-        Me.TxtHeadFont = New System.Windows.Forms.TextBox
+        Me.TxtHeadText = New System.Windows.Forms.TextBox
         Me.ChkShowHeading = New System.Windows.Forms.CheckBox
         Me.BtnOk = New System.Windows.Forms.Button
         Me.BtnCancel = New System.Windows.Forms.Button
@@ -53,7 +53,7 @@ Partial Class FrmSettings
         Me.GroupBox1.Controls.Add(Me.BtnForeColor)
         Me.GroupBox1.Controls.Add(Me.BtnFont)
         Me.GroupBox1.Controls.Add(Me.LblHeadText)
-        Me.GroupBox1.Controls.Add(Me.TxtHeadFont)
+        Me.GroupBox1.Controls.Add(Me.TxtHeadText)
         Me.GroupBox1.Controls.Add(Me.ChkShowHeading)
         Me.GroupBox1.Location = New System.Drawing.Point(14, 14)
         Me.GroupBox1.Name = "GroupBox1"
@@ -80,13 +80,13 @@ Partial Class FrmSettings
         Me.LblHeadText.TabIndex = 2
         Me.LblHeadText.Text = "&Heading: "
         '
-        'TxtHeadFont
+        'TxtHeadText
         '
-        Me.TxtHeadFont.Location = New System.Drawing.Point(72, 58)
-        Me.TxtHeadFont.MaxLength = 100
-        Me.TxtHeadFont.Name = "TxtHeadFont"
-        Me.TxtHeadFont.Size = New System.Drawing.Size(277, 23)
-        Me.TxtHeadFont.TabIndex = 1
+        Me.TxtHeadText.Location = New System.Drawing.Point(72, 58)
+        Me.TxtHeadText.MaxLength = 100
+        Me.TxtHeadText.Name = "TxtHeadText"
+        Me.TxtHeadText.Size = New System.Drawing.Size(277, 23)
+        Me.TxtHeadText.TabIndex = 1
         '
         'ChkShowHeading
         '
@@ -212,7 +212,7 @@ Partial Class FrmSettings
     Friend WithEvents ChkShowHeading As System.Windows.Forms.CheckBox
     Friend WithEvents BtnOk As System.Windows.Forms.Button
     Friend WithEvents BtnCancel As System.Windows.Forms.Button
-    Friend WithEvents TxtHeadFont As System.Windows.Forms.TextBox
+    Friend WithEvents TxtHeadText As System.Windows.Forms.TextBox
     Friend WithEvents LblHeadText As System.Windows.Forms.Label
     Friend WithEvents BtnFont As System.Windows.Forms.Button
     Friend WithEvents BtnBackColor As System.Windows.Forms.Button

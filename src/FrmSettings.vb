@@ -3,7 +3,7 @@ Public Class FrmSettings
     Dim THForeColor, THBackColor As Color
 
     Private Sub ChkShowHeading_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkShowHeading.CheckedChanged
-        TxtHeadFont.Enabled = ChkShowHeading.Checked
+        TxtHeadText.Enabled = ChkShowHeading.Checked
         BtnFont.Enabled = ChkShowHeading.Checked
         BtnForeColor.Enabled = ChkShowHeading.Checked
         BtnBackColor.Enabled = ChkShowHeading.Checked
@@ -16,7 +16,7 @@ Public Class FrmSettings
         THForeColor = My.Settings.HeadForeColor
         THBackColor = My.Settings.HeadBackColor
 
-        TxtHeadFont.Text = My.Settings.HeadText
+        TxtHeadText.Text = My.Settings.HeadText
         ' Clears the designer's Indeterminate state so a saved True shows a plain tick; a saved
         ' False then raises CheckedChanged and disables the heading controls.
         ChkShowHeading.CheckState = CheckState.Checked
@@ -31,7 +31,7 @@ Public Class FrmSettings
         ' When the heading is hidden, the previously saved font, text and colours are kept.
         If ChkShowHeading.Checked = True Then
             My.Settings.HeadFont = THFont
-            My.Settings.HeadText = TxtHeadFont.Text
+            My.Settings.HeadText = TxtHeadText.Text
             My.Settings.HeadForeColor = THForeColor
             My.Settings.HeadBackColor = THBackColor
         End If

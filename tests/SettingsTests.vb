@@ -21,7 +21,7 @@ Public Class SettingsTests
         SetHeading("Before", True)
         Using Main = ShowMain()
             ChangeSettings(Main, Function(Settings)
-                                     Settings.TxtHeadFont.Text = "After"
+                                     Settings.TxtHeadText.Text = "After"
                                      Return Settings.BtnOk
                                  End Function)
             Assert.Equal("After", Main.LblHeader.Text)
@@ -31,7 +31,7 @@ Public Class SettingsTests
             Dim TextEditable = True
             ChangeSettings(Main, Function(Settings)
                                      Settings.ChkShowHeading.Checked = False
-                                     TextEditable = Settings.TxtHeadFont.Enabled
+                                     TextEditable = Settings.TxtHeadText.Enabled
                                      Return Settings.BtnOk
                                  End Function)
             Assert.False(TextEditable)
@@ -45,7 +45,7 @@ Public Class SettingsTests
         SetHeading("Kept", True)
         Using Main = ShowMain()
             ChangeSettings(Main, Function(Settings)
-                                     Settings.TxtHeadFont.Text = "Dropped"
+                                     Settings.TxtHeadText.Text = "Dropped"
                                      Settings.ChkShowHeading.Checked = False
                                      Return Settings.BtnCancel
                                  End Function)
