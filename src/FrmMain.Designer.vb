@@ -36,7 +36,7 @@ Partial Class FrmMain
         Me.ChkRow2 = New System.Windows.Forms.CheckBox()
         Me.ChkRow1 = New System.Windows.Forms.CheckBox()
         Me.ChkJ5 = New System.Windows.Forms.CheckBox()
-        Me.LblText = New System.Windows.Forms.Label()
+        Me.LblNumber = New System.Windows.Forms.Label()
         Me.LblHeader = New System.Windows.Forms.Label()
         Me.FrmSplitter = New System.Windows.Forms.SplitContainer()
         Me.TLPTokens = New System.Windows.Forms.TableLayoutPanel()
@@ -255,21 +255,21 @@ Partial Class FrmMain
         Me.TambolaTip.SetToolTip(Me.ChkJ5, "Indicate Fast 5 option")
         Me.ChkJ5.UseVisualStyleBackColor = False
         '
-        'LblText
+        'LblNumber
         '
-        Me.LblText.BackColor = System.Drawing.Color.Transparent
-        Me.LblText.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.LblText.Font = New System.Drawing.Font("Cambria", 150.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LblText.ForeColor = System.Drawing.Color.Crimson
-        Me.LblText.ImageKey = "(none)"
-        Me.LblText.Location = New System.Drawing.Point(0, 0)
-        Me.LblText.Name = "LblText"
-        Me.LblText.Size = New System.Drawing.Size(820, 535)
-        Me.LblText.TabIndex = 0
-        Me.LblText.Text = "00"
-        Me.LblText.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.TambolaTip.SetToolTip(Me.LblText, "Number currently called")
-        Me.LblText.UseCompatibleTextRendering = True
+        Me.LblNumber.BackColor = System.Drawing.Color.Transparent
+        Me.LblNumber.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.LblNumber.Font = New System.Drawing.Font("Cambria", 150.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LblNumber.ForeColor = System.Drawing.Color.Crimson
+        Me.LblNumber.ImageKey = "(none)"
+        Me.LblNumber.Location = New System.Drawing.Point(0, 0)
+        Me.LblNumber.Name = "LblNumber"
+        Me.LblNumber.Size = New System.Drawing.Size(820, 535)
+        Me.LblNumber.TabIndex = 0
+        Me.LblNumber.Text = "00"
+        Me.LblNumber.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.TambolaTip.SetToolTip(Me.LblNumber, "Number currently called")
+        Me.LblNumber.UseCompatibleTextRendering = True
         '
         'LblHeader
         '
@@ -303,7 +303,7 @@ Partial Class FrmMain
         Me.FrmSplitter.Panel2.BackColor = System.Drawing.Color.GhostWhite
         Me.FrmSplitter.Panel2.Controls.Add(Me.BtnTokenShow)
         Me.FrmSplitter.Panel2.Controls.Add(Me.TLPTokens)
-        Me.FrmSplitter.Panel2.Controls.Add(Me.LblText)
+        Me.FrmSplitter.Panel2.Controls.Add(Me.LblNumber)
         Me.FrmSplitter.Panel2.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.FrmSplitter.Size = New System.Drawing.Size(820, 535)
         Me.FrmSplitter.SplitterDistance = 457
@@ -473,7 +473,7 @@ Partial Class FrmMain
     Friend WithEvents ChkRow2 As System.Windows.Forms.CheckBox
     Friend WithEvents ChkRow1 As System.Windows.Forms.CheckBox
     Friend WithEvents ChkJ5 As System.Windows.Forms.CheckBox
-    Friend WithEvents LblText As System.Windows.Forms.Label
+    Friend WithEvents LblNumber As System.Windows.Forms.Label
     Friend WithEvents BtnSettings As System.Windows.Forms.Button
 
 End Class

@@ -41,7 +41,7 @@ Public Class FrmMain
             LblTokens(x).Enabled = False
             LblTokens(x).Font = New Font("Calibri", LblTokens(x).Height / 2.2, FontStyle.Regular, GraphicsUnit.Point)
         Next
-        LblText.Text = ""
+        LblNumber.Text = ""
         BtnRandom.Focus()
     End Sub
 
@@ -68,7 +68,7 @@ Public Class FrmMain
                 If LblTokens(r - 1).Enabled = False Then
                     Tokens(TokenCount) = r
                     TokenCount += 1
-                    LblText.Text = r.ToString("00")
+                    LblNumber.Text = r.ToString("00")
 
 
                     If ChkSpeech.Checked Then
@@ -78,9 +78,9 @@ Public Class FrmMain
                         Try
                             ' Relies on the two-character "00" text: "07" is spoken as "0", "7",
                             ' then "07".
-                            synth.Speak(LblText.Text.Substring(0, 1))
-                            synth.Speak(LblText.Text.Substring(1, 1))
-                            synth.Speak(LblText.Text)
+                            synth.Speak(LblNumber.Text.Substring(0, 1))
+                            synth.Speak(LblNumber.Text.Substring(1, 1))
+                            synth.Speak(LblNumber.Text)
                         Catch ex As Exception
 
                         End Try
@@ -159,12 +159,12 @@ Public Class FrmMain
                 End If
                 LblTokens(x).Visible = True
             Next
-            If LblText.Width < LblText.Height Then
-                newfontsize = LblText.Width
+            If LblNumber.Width < LblNumber.Height Then
+                newfontsize = LblNumber.Width
             Else
-                newfontsize = LblText.Height
+                newfontsize = LblNumber.Height
             End If
-            LblText.Font = New Font("Cambria", CSng(newfontsize / 2.3), FontStyle.Regular, GraphicsUnit.Point)
+            LblNumber.Font = New Font("Cambria", CSng(newfontsize / 2.3), FontStyle.Regular, GraphicsUnit.Point)
         Catch ex As Exception
 
         End Try
@@ -239,7 +239,7 @@ Public Class FrmMain
                 BtnTokenShow.Tag = "S"
             End If
             BtnTokenShow.PerformClick()
-            LblText.Text = ""
+            LblNumber.Text = ""
             TokenCount = 0
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Main Load")

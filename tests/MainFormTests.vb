@@ -44,8 +44,8 @@ Public Class MainFormTests
         Using Main = ShowMain()
             CallNumbers(Main, 1)
 
-            Dim Called = CInt(Main.LblText.Text)
-            Assert.Equal(Called.ToString("00"), Main.LblText.Text)
+            Dim Called = CInt(Main.LblNumber.Text)
+            Assert.Equal(Called.ToString("00"), Main.LblNumber.Text)
             Assert.True(Board(Main)(Called - 1).Enabled)
             Assert.True(Board(Main)(Called - 1).Font.Bold)
             Assert.Equal(1, Board(Main).Where(Function(L) L.Enabled).Count())
@@ -63,10 +63,10 @@ Public Class MainFormTests
             Assert.Equal(Enumerable.Range(1, 90), Tokens.Take(90).OrderBy(Function(N) N))
             Assert.True(Board(Main).All(Function(L) L.Enabled))
             Assert.False(Main.BtnRandom.Enabled)
-            Dim Last = Main.LblText.Text
+            Dim Last = Main.LblNumber.Text
             CallNumbers(Main, 1)
             Assert.Equal(90, TokenCount)
-            Assert.Equal(Last, Main.LblText.Text)
+            Assert.Equal(Last, Main.LblNumber.Text)
         End Using
     End Sub
 
@@ -84,7 +84,7 @@ Public Class MainFormTests
                 Main.ChkSpeech.Checked = True
                 CallNumbers(Main, 1)
 
-                Dim Number = Main.LblText.Text
+                Dim Number = Main.LblNumber.Text
                 Assert.Equal({Number.Substring(0, 1), Number.Substring(1, 1), Number}, IO.File.ReadAllLines(Spoken))
             End Using
         Finally
@@ -135,7 +135,7 @@ Public Class MainFormTests
 
             Main.BtnClear.PerformClick()
 
-            Assert.Equal("", Main.LblText.Text)
+            Assert.Equal("", Main.LblNumber.Text)
             Assert.Equal(0, TokenCount)
             Assert.True(Board(Main).All(Function(L) Not L.Enabled))
             Assert.False(Main.ChkJ5.Checked)
