@@ -4,7 +4,7 @@ Public Class FrmMain
     ''' The array has 91 slots, but every loop stops at Length - 2, so only indices 0 to 89 are
     ''' used, one per number 1 to 90.
     ''' </summary>
-    Private LblTokens(90) As Label
+    Private LblTokens(THAMBOLACOUNT) As Label
     Private LastRandom As Byte
     Dim synth = New Speech.Synthesis.SpeechSynthesizer
     Private Sub BtnClose_Click(sender As System.Object, e As System.EventArgs) Handles BtnClose.Click
@@ -94,7 +94,7 @@ Public Class FrmMain
                     LblTokens(r).Enabled = True
                     ' Exit Sub skips the re-enable below, so drawing stays off until the game is
                     ' restarted.
-                    If TokenCount >= 90 Then
+                    If TokenCount >= THAMBOLACOUNT Then
                         MsgBox("Game is OVer", MsgBoxStyle.Exclamation)
                         BtnRandom.Enabled = False
                         BtnClear.Focus()
