@@ -153,9 +153,9 @@ Public Class FrmMain
                 End If
                 LblTokens(x).Tag = newfontsize
                 If Not LblTokens(x).Enabled Then
-                    LblTokens(x).Font = New Font("Cambria", CSng(newfontsize), FontStyle.Regular, GraphicsUnit.Point)
+                    LblTokens(x).Font = New Font("Cambria", newfontsize, FontStyle.Regular, GraphicsUnit.Point)
                 Else
-                    LblTokens(x).Font = New Font("Cambria", CSng(newfontsize), FontStyle.Bold, GraphicsUnit.Point)
+                    LblTokens(x).Font = New Font("Cambria", newfontsize, FontStyle.Bold, GraphicsUnit.Point)
                 End If
                 LblTokens(x).Visible = True
             Next

@@ -88,7 +88,7 @@ Public Class FrmSettings
         Catch ex As IO.FileNotFoundException
 
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly + 0, "Image Error")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Image Error")
         End Try
     End Sub
 
@@ -109,7 +109,7 @@ Public Class FrmSettings
                         Img.Save(DataFolderPath & "\HeadingBack.png", Imaging.ImageFormat.Png)
                     End Using
                 Catch ex As Exception
-                    MsgBox(ex.Message, MsgBoxStyle.OkOnly + 0, "Image Error")
+                    MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Image Error")
                 End Try
             End If
         Catch ex As Exception

@@ -24,7 +24,7 @@ Module ModComm
                 My.Computer.FileSystem.CreateDirectory(DataFolderPath)
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly + 0, "Set Folder")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Set Folder")
         End Try
     End Sub
 
