@@ -3,7 +3,7 @@ Module ModComm
     ''' The array bound is inclusive, so this holds 91 entries, 0 to 90.
     ''' </summary>
     Public Tokens(THAMBOLACOUNT) As Integer
-    Public TokenCount, TokenTemp As Integer
+    Public TokenCount As Integer
     Public DataFolderPath As String
     Public Const THAMBOLACOUNT = 90
     Public Sub Delay(ByVal MilliSeconds As Double)
